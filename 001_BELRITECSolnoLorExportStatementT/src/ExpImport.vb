@@ -586,7 +586,7 @@ Public Class ReconciliationImportDetailRecords
         mCol.Remove(vntIndexKey)
     End Sub
 
-    Public ReadOnly Property Item(ByVal vntIndexKey As Object) As TransactionsDetailRecord
+    Public ReadOnly Property Item(ByVal vntIndexKey As Object) As ReconciliationImportDetailRecord
         Get
             Item = mCol.Item(vntIndexKey)
         End Get
@@ -636,6 +636,93 @@ Public Class ReconciliationImportDetailRecords
         ' still point to the same record.
         objNewMember = Nothing
     End Function
+End Class
+''' <summary>
+''' Reconciliation import detail record with every field kept as text, as given to
+''' ReconciliationImportDetailRecords.Add.
+''' </summary>
+Public Class ReconciliationImportDetailRecord
+    Private mvarRecordType As String 'local copy
+    Private mvarTransactionCode As String 'local copy
+    Private mvarAmount As String 'local copy
+    Private mvarSpare As String 'local copy
+    Private mvarSerialNumber As String 'local copy
+    Private mvarParticulars As String 'local copy
+    Private mvarOtherPartyName As String 'local copy
+    Private mvarGLTransDate As String 'local copy
+    Private mvarAnalysisCode As String 'local copy
+    Public Property RecordType() As String
+        Get
+            RecordType = mvarRecordType
+        End Get
+        Set(ByVal value As String)
+            mvarRecordType = value
+        End Set
+    End Property
+    Public Property TransactionCode() As String
+        Get
+            TransactionCode = mvarTransactionCode
+        End Get
+        Set(ByVal value As String)
+            mvarTransactionCode = value
+        End Set
+    End Property
+    Public Property Amount() As String
+        Get
+            Amount = mvarAmount
+        End Get
+        Set(ByVal value As String)
+            mvarAmount = value
+        End Set
+    End Property
+    Public Property Spare() As String
+        Get
+            Spare = mvarSpare
+        End Get
+        Set(ByVal value As String)
+            mvarSpare = value
+        End Set
+    End Property
+    Public Property SerialNumber() As String
+        Get
+            SerialNumber = mvarSerialNumber
+        End Get
+        Set(ByVal value As String)
+            mvarSerialNumber = value
+        End Set
+    End Property
+    Public Property Particulars() As String
+        Get
+            Particulars = mvarParticulars
+        End Get
+        Set(ByVal value As String)
+            mvarParticulars = value
+        End Set
+    End Property
+    Public Property OtherPartyName() As String
+        Get
+            OtherPartyName = mvarOtherPartyName
+        End Get
+        Set(ByVal value As String)
+            mvarOtherPartyName = value
+        End Set
+    End Property
+    Public Property GLTransDate() As String
+        Get
+            GLTransDate = mvarGLTransDate
+        End Get
+        Set(ByVal value As String)
+            mvarGLTransDate = value
+        End Set
+    End Property
+    Public Property AnalysisCode() As String
+        Get
+            AnalysisCode = mvarAnalysisCode
+        End Get
+        Set(ByVal value As String)
+            mvarAnalysisCode = value
+        End Set
+    End Property
 End Class
 ''' <summary>
 ''' Reconciliation trailer fields are kept as text, unlike TransactionTrailerRecord, so leading
