@@ -5,7 +5,7 @@ Public Class LibraryTests
     Public Shared ReadOnly Widths() As Integer = {2, 3, 15, 1, 12, 12, 12, 6, 6, 6, 2, 4, 2, 2, 4, 7, 3, 1, 12, 12, 12, 20, 4}
 
     ''' <summary>
-    ''' A 160-character detail line: "02", then field i filled with the letter Letter + i.
+    ''' A 160-character detail line: "02", then field i filled with the character Letter + i.
     ''' </summary>
     Public Shared Function DetailLine(ByVal Letter As Char) As String
         Dim Line As String = "02"
@@ -17,7 +17,7 @@ Public Class LibraryTests
 
     Public Shared Function WriteStatementFile() As String
         Dim FileName As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllLines(FileName, {"01" & Space(158), DetailLine("A"c), DetailLine("a"c), "03" & StrDup(158, "0"c), New TransactionFinalTrailerRecord().getTrailer})
+        IO.File.WriteAllLines(FileName, {"01" & Space(158), DetailLine("A"c), DetailLine("0"c), "03" & StrDup(158, "0"c), New TransactionFinalTrailerRecord().getTrailer})
         Return FileName
     End Function
 
@@ -38,7 +38,7 @@ Public Class LibraryTests
         Assert.Equal(DetailLine("A"c), String.Join("", Fields(Records(0))))
         Assert.Equal("BBB", Records(0).TransCode)
         Assert.Equal(StrDup(20, "V"c), Records(0).OtherPartyName)
-        Assert.Equal(StrDup(4, "w"c), Records(1).Blank)
+        Assert.Equal("FFFF", Records(1).Blank)
         Assert.Equal(22, CType(File.ColumnNames.Item("Detail"), ArrayList).Count)
     End Sub
 

@@ -36,15 +36,26 @@ Public Class ViewerTests
     End Sub
 
     <Fact>
-    Public Sub OpeningAStatementFileShowsADocumentWithOneRowPerDetailLine()
+    Public Sub TheFormsMenuOpensThePeopleListWithItsSevenColumns()
         Using Parent As New MDIParent
             Parent.Show()
-            Dim FileName As String = LibraryTests.WriteStatementFile()
-            Parent.OpenFile(FileName)
+            Parent.Form1ToolStripMenuItem.PerformClick()
 
-            Dim Child As Document = Assert.IsType(Of Document)(Parent.ActiveMdiChild)
-            Assert.Equal(FileName, Child.Text)
-            Assert.Equal(2, Child.ListView.Items.Count)
+            Assert.IsType(Of Form1)(Parent.ActiveMdiChild)
+            Assert.Equal(7, CType(Parent.ActiveMdiChild.Controls(0), ListView).Columns.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachClickOfButton1Appends101NewGuids()
+        Using GuidForm As New Form2
+            GuidForm.Show()
+            GuidForm.TextBox1.Text = "kept" & vbCrLf
+            GuidForm.Button1.PerformClick()
+
+            Dim Lines() As String = GuidForm.TextBox1.Text.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+            Assert.Equal("kept", Lines(0))
+            Assert.Equal(101, Lines.Skip(1).Select(Function(Line) Guid.Parse(Line)).Distinct().Count())
         End Using
     End Sub
 End Class

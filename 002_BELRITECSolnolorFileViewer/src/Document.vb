@@ -133,9 +133,8 @@ Public Class Document
         ' With nothing selected, only the header row is copied.
         For RunningCount As Integer = 0 To lv.SelectedItems.Count - 1
 
-            ' Stops at Count - 2, so the last column's text is not copied, though the header row
-            ' lists every column. A copy and paste round trip gives rows one field shorter.
-            For rcount As Integer = 0 To lv.Columns.Count - 2
+            ' Every column is copied, as in the header row.
+            For rcount As Integer = 0 To lv.Columns.Count - 1
                 sb.Append(lv.SelectedItems(RunningCount).SubItems(rcount).Text)
                 sb.Append(ControlChars.Tab)
             Next
