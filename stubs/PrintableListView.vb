@@ -5,6 +5,8 @@ Namespace PrintableListView
         Inherits ListView
 
         Private mRow As Integer
+        ' Mono's printer graphics drop text that a layout rectangle clips, so cells are trimmed, not clipped.
+        Private ReadOnly mCellFormat As New StringFormat(StringFormatFlags.NoWrap Or StringFormatFlags.NoClip) With {.Trimming = StringTrimming.EllipsisCharacter}
 
         Public Property Title As String = ""
         ''' <summary>
@@ -70,7 +72,7 @@ Namespace PrintableListView
         Private Sub DrawRow(ByVal Graphics As Graphics, ByVal RowFont As Font, ByVal Cells As List(Of String), ByVal Left As Single, ByVal Top As Single, ByVal LineHeight As Single, ByVal Scale As Single)
             For i As Integer = 0 To Math.Min(Cells.Count, Columns.Count) - 1
                 Dim Width As Single = Columns(i).Width * Scale
-                Graphics.DrawString(Cells(i), RowFont, Brushes.Black, New RectangleF(Left, Top, Width, LineHeight))
+                Graphics.DrawString(Cells(i), RowFont, Brushes.Black, New RectangleF(Left, Top, Width, LineHeight), mCellFormat)
                 Left += Width
             Next
         End Sub
