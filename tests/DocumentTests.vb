@@ -87,6 +87,10 @@ Public Class DocumentTests
         Assert.True(Child.Find("GGG"))
         Assert.Equal({0}, Child.ListView.SelectedIndices.Cast(Of Integer))
         Assert.False(Child.Find("ZZZ"))
+
+        Child.SelectAll()
+        Assert.True(Child.Find("GGG"))
+        Assert.True(Child.ListView.Items(0).Selected)
     End Sub
 
     <Fact>

@@ -285,7 +285,7 @@ Public Class Document
 
 
         If ListView.SelectedIndices.Count > 0 Then
-            If ListView.SelectedIndices(0) <> ListView.Items.Count() - 1 Then
+            If ListView.SelectedIndices(ListView.SelectedIndices.Count - 1) <> ListView.Items.Count() - 1 Then
                 ' The search begins just after the last selected item and matches item or sub item
                 ' text.
                 lvi = ListView.FindItemWithText(strSearchText, True, CType(IIf(ListView.SelectedIndices.Count > 0, ListView.SelectedIndices(ListView.SelectedIndices.Count - 1) + 1, ListView.SelectedIndices(0) + 1), Integer))
