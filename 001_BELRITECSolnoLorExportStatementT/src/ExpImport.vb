@@ -622,7 +622,7 @@ Public Class ReconciliationImportDetailRecords
         objNewMember.GLTransDate = GLTransDate
         objNewMember.Spare = Spare
         objNewMember.Amount = Amount
-        objNewMember.Amount = Amount
+        objNewMember.Spare2 = Spare2
         objNewMember.AnalysisCode = AnalysisCode
         ' An empty or Nothing key adds the record without a key. A duplicate key, compared without
         ' regard to case, raises an ArgumentException and the record is not added.
@@ -651,6 +651,7 @@ Public Class ReconciliationImportDetailRecord
     Private mvarOtherPartyName As String 'local copy
     Private mvarGLTransDate As String 'local copy
     Private mvarAnalysisCode As String 'local copy
+    Private mvarSpare2 As String 'local copy
     Public Property RecordType() As String
         Get
             RecordType = mvarRecordType
@@ -721,6 +722,14 @@ Public Class ReconciliationImportDetailRecord
         End Get
         Set(ByVal value As String)
             mvarAnalysisCode = value
+        End Set
+    End Property
+    Public Property Spare2() As String
+        Get
+            Spare2 = mvarSpare2
+        End Get
+        Set(ByVal value As String)
+            mvarSpare2 = value
         End Set
     End Property
 End Class
