@@ -99,7 +99,7 @@ Public Class DocumentTests
         Assert.Equal("", Source.GetItemText(Source.ListView))
         Source.SelectAll()
         Dim Dragged As String = Source.GetItemText(Source.ListView)
-        Assert.Equal(RowText(Source.ListView.Items(0)).Replace(ControlChars.Tab, ",") & "|" & RowText(Source.ListView.Items(1)).Replace(ControlChars.Tab, ","), Dragged)
+        Assert.Equal(RowText(Source.ListView.Items(0)) & ControlChars.Lf & RowText(Source.ListView.Items(1)), Dragged)
 
         Dim Target As Document = OpenDocument()
         Dim Drop As New DragEventArgs(New DataObject(DataFormats.Text, Dragged), 0, 0, 0, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.None)

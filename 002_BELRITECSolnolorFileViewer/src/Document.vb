@@ -189,18 +189,18 @@ Public Class Document
         lvi = CType(ie.Current, ListViewItem)
 
         'Now we start building the item with the subitems.
-        's3=Field1|Field2|Field3|Field4 where Field1 is subitem 0 ...
+        's3=Field1 Tab Field2 Tab Field3 Tab Field4 where Field1 is subitem 0 ...
 
         s3 = ""
 
-        ' Fields are joined by "," and rows by "|". For example, rows {a,b} and {c,d} give
-        ' "a,b|c,d". A field holding "," or "|" splits differently when dropped.
+        ' Fields are joined by Tab and rows by Lf, so a "," or "|" in a field stays in that field.
+        ' For example, rows {a,b} and {c,d} give "a" Tab "b" Lf "c" Tab "d".
         For Each lvi In LVIEW.SelectedItems
             For z = 0 To lvi.SubItems.Count - 1
-                s3 = s3 + lvi.SubItems(z).Text + ","
+                s3 = s3 + lvi.SubItems(z).Text + ControlChars.Tab
             Next
             s3 = s3.Substring(0, s3.Length - 1)
-            s3 = s3 + "|"
+            s3 = s3 + ControlChars.Lf
             My.Application.DoEvents()
         Next
 
@@ -240,9 +240,9 @@ Public Class Document
         Dim z As Long
         ' Splits the GetItemText format back into rows and fields, and appends each as a new item
         ' at the end.
-        s1 = CType(val2.Split(CType("|", Char)), String())
+        s1 = CType(val2.Split(ControlChars.Lf), String())
         For z = 0 To s1.Length - 1
-            s2 = CType(s1(z).Split(CType(",", Char)), String())
+            s2 = CType(s1(z).Split(ControlChars.Tab), String())
             ListView.Items.Add(New ListViewItem(s2, 0))
         Next z
 
