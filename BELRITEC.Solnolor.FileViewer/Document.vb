@@ -21,9 +21,7 @@ Public Class Document
 
         For intC As Integer = 0 To ColNames.Count - 1
 
-            Dim List_Column As New ColumnHeader
-            List_Column = ListView.Columns.Add(CType(ColNames.Item(intC), String), 150, HorizontalAlignment.Center)
-            List_Column.Text = CType(ColNames.Item(intC), String)
+            ListView.Columns.Add(CType(ColNames.Item(intC), String), 150, HorizontalAlignment.Center)
 
         Next
 
@@ -63,43 +61,43 @@ Public Class Document
         ListView.SetBounds(0, 0, Me.Width - 8, Me.Height - 33)
     End Sub
 
-    Private Sub mvarStatementTransactionFile_AddedDetailRecord(ByVal byvalTransactionsDetailRecord As BELRITEC.SolnoLor.ExportStatementTransactions.TransactionsDetailRecord) Handles mvarStatementTransactionFile.AddedDetailRecord
+    Private Sub mvarStatementTransactionFile_AddedDetailRecord(ByVal DetailRecord As BELRITEC.SolnoLor.ExportStatementTransactions.TransactionsDetailRecord) Handles mvarStatementTransactionFile.AddedDetailRecord
 
         ' Code becomes column 0 and the sub items follow in this order. It must stay in step with
         ' the order of the "Detail" column names.
-        Dim List_Item As ListViewItem = ListView.Items.Add(byvalTransactionsDetailRecord.Code)
+        Dim List_Item As ListViewItem = ListView.Items.Add(DetailRecord.Code)
         With List_Item.SubItems
 
-            .Add(byvalTransactionsDetailRecord.TransCode)
-            .Add(byvalTransactionsDetailRecord.Amount)
-            .Add(byvalTransactionsDetailRecord.Spare)
-            .Add(byvalTransactionsDetailRecord.SerialNumber)
-            .Add(byvalTransactionsDetailRecord.NumericParticulars)
-            .Add(byvalTransactionsDetailRecord.NumericAnalysisCode)
-            .Add(byvalTransactionsDetailRecord.OriginatingDate)
-            .Add(byvalTransactionsDetailRecord.PostedDate)
-            .Add(byvalTransactionsDetailRecord.DueDate)
+            .Add(DetailRecord.TransCode)
+            .Add(DetailRecord.Amount)
+            .Add(DetailRecord.Spare)
+            .Add(DetailRecord.SerialNumber)
+            .Add(DetailRecord.NumericParticulars)
+            .Add(DetailRecord.NumericAnalysisCode)
+            .Add(DetailRecord.OriginatingDate)
+            .Add(DetailRecord.PostedDate)
+            .Add(DetailRecord.DueDate)
 
-            .Add(byvalTransactionsDetailRecord.OriginatingBank)
-            .Add(byvalTransactionsDetailRecord.OriginatingBranch)
-            .Add(byvalTransactionsDetailRecord.InputSource)
-            .Add(byvalTransactionsDetailRecord.OtherPartyAccountBank)
+            .Add(DetailRecord.OriginatingBank)
+            .Add(DetailRecord.OriginatingBranch)
+            .Add(DetailRecord.InputSource)
+            .Add(DetailRecord.OtherPartyAccountBank)
 
-            .Add(byvalTransactionsDetailRecord.OtherPartyAccountBranch)
-            .Add(byvalTransactionsDetailRecord.OtherPartyAccountAccount)
-            .Add(byvalTransactionsDetailRecord.Suffix)
-            .Add(byvalTransactionsDetailRecord.Spare2)
+            .Add(DetailRecord.OtherPartyAccountBranch)
+            .Add(DetailRecord.OtherPartyAccountAccount)
+            .Add(DetailRecord.Suffix)
+            .Add(DetailRecord.Spare2)
 
-            .Add(byvalTransactionsDetailRecord.AlphaParticulars)
-            .Add(byvalTransactionsDetailRecord.AlphaReference)
-            .Add(byvalTransactionsDetailRecord.OtherPartyName)
-            .Add(byvalTransactionsDetailRecord.Blank)
+            .Add(DetailRecord.AlphaParticulars)
+            .Add(DetailRecord.AlphaReference)
+            .Add(DetailRecord.OtherPartyName)
+            .Add(DetailRecord.Blank)
 
         End With
 
     End Sub
     Public Sub Copy()
-        CopyListViewSeletedItemsToClipboard(ListView)
+        CopyListViewSelectedItemsToClipboard(ListView)
     End Sub
 
     Private Sub CopyListViewToClipboard(ByVal lv As ListView)
@@ -122,7 +120,7 @@ Public Class Document
         Next
         My.Computer.Clipboard.SetText(sb.ToString)
     End Sub
-    Private Sub CopyListViewSeletedItemsToClipboard(ByVal lv As ListView)
+    Private Sub CopyListViewSelectedItemsToClipboard(ByVal lv As ListView)
         Dim sb As New System.Text.StringBuilder
         For RunningCount As Integer = 0 To lv.Columns.Count - 1
             sb.Append(lv.Columns(RunningCount).Text)
@@ -170,42 +168,35 @@ Public Class Document
         End If
 
     End Sub
-    Public Function GetItemText(ByVal LVIEW As ListView) As String
-        Dim cnt As Integer
+    Public Function GetItemText(ByVal lv As ListView) As String
         Dim lvi As ListViewItem
         Dim z As Integer
 
-        cnt = LVIEW.SelectedIndices.Count
-
         ' Returns "" when nothing is selected, so ItemDrag starts no drag.
-        If cnt <= 0 Then
+        If lv.SelectedIndices.Count <= 0 Then
             GetItemText = ""
             Exit Function
         End If
-        Dim s3 As String
-        Dim ie As IEnumerator
-        ie = LVIEW.SelectedItems.GetEnumerator
-        ie.MoveNext()
-        lvi = CType(ie.Current, ListViewItem)
+        Dim ItemText As String
 
         'Now we start building the item with the subitems.
-        's3=Field1 Tab Field2 Tab Field3 Tab Field4 where Field1 is subitem 0 ...
+        'ItemText=Field1 Tab Field2 Tab Field3 Tab Field4 where Field1 is subitem 0 ...
 
-        s3 = ""
+        ItemText = ""
 
         ' Fields are joined by Tab and rows by Lf, so a "," or "|" in a field stays in that field.
         ' For example, rows {a,b} and {c,d} give "a" Tab "b" Lf "c" Tab "d".
-        For Each lvi In LVIEW.SelectedItems
+        For Each lvi In lv.SelectedItems
             For z = 0 To lvi.SubItems.Count - 1
-                s3 = s3 + lvi.SubItems(z).Text + ControlChars.Tab
+                ItemText = ItemText + lvi.SubItems(z).Text + ControlChars.Tab
             Next
-            s3 = s3.Substring(0, s3.Length - 1)
-            s3 = s3 + ControlChars.Lf
+            ItemText = ItemText.Substring(0, ItemText.Length - 1)
+            ItemText = ItemText + ControlChars.Lf
             My.Application.DoEvents()
         Next
 
-        s3 = s3.Substring(0, s3.Length - 1)
-        Return s3
+        ItemText = ItemText.Substring(0, ItemText.Length - 1)
+        Return ItemText
 
     End Function
     Private Sub ListView_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles ListView.ItemDrag
@@ -215,9 +206,9 @@ Public Class Document
 
         ListView.DoDragDrop(s, DragDropEffects.Copy Or DragDropEffects.Move)
     End Sub
-    Dim lv2_mdown As Boolean = False
+    Dim ListViewMouseIsDown As Boolean = False
     Private Sub ListView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        lv2_mdown = True
+        ListViewMouseIsDown = True
     End Sub
 
     Private Sub ListView_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView.DragEnter
@@ -232,18 +223,18 @@ Public Class Document
 
     Private Sub ListView_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView.DragDrop
         'Add the dropped items.
-        Dim val2 As String
-        val2 = e.Data.GetData(DataFormats.Text).ToString
+        Dim DroppedText As String
+        DroppedText = e.Data.GetData(DataFormats.Text).ToString
 
-        Dim s1() As String
-        Dim s2() As String
+        Dim Rows() As String
+        Dim Fields() As String
         Dim z As Long
         ' Splits the GetItemText format back into rows and fields, and appends each as a new item
         ' at the end.
-        s1 = CType(val2.Split(ControlChars.Lf), String())
-        For z = 0 To s1.Length - 1
-            s2 = CType(s1(z).Split(ControlChars.Tab), String())
-            ListView.Items.Add(New ListViewItem(s2, 0))
+        Rows = DroppedText.Split(ControlChars.Lf)
+        For z = 0 To Rows.Length - 1
+            Fields = Rows(z).Split(ControlChars.Tab)
+            ListView.Items.Add(New ListViewItem(Fields, 0))
         Next z
 
     End Sub
@@ -276,8 +267,8 @@ Public Class Document
         Dim found As Boolean = False
         Dim lvi As ListViewItem
 
-        Dim m As Object
-        m = ListView.MultiSelect
+        Dim OldMultiSelect As Boolean
+        OldMultiSelect = ListView.MultiSelect
 
         ' Single selection makes the found item the only selected one. The old setting is restored
         ' at the end.
@@ -288,7 +279,7 @@ Public Class Document
             If ListView.SelectedIndices(ListView.SelectedIndices.Count - 1) <> ListView.Items.Count() - 1 Then
                 ' The search begins just after the last selected item and matches item or sub item
                 ' text.
-                lvi = ListView.FindItemWithText(strSearchText, True, CType(IIf(ListView.SelectedIndices.Count > 0, ListView.SelectedIndices(ListView.SelectedIndices.Count - 1) + 1, ListView.SelectedIndices(0) + 1), Integer))
+                lvi = ListView.FindItemWithText(strSearchText, True, ListView.SelectedIndices(ListView.SelectedIndices.Count - 1) + 1)
             Else
                 lvi = ListView.FindItemWithText(strSearchText, True, 0)
             End If
@@ -309,7 +300,7 @@ Public Class Document
                 found = True
             End If
         End If
-        ListView.MultiSelect = m
+        ListView.MultiSelect = OldMultiSelect
         Return found
 
     End Function
